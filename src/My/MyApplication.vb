@@ -1,0 +1,9 @@
+Namespace My
+
+Partial Friend Class MyApplication
+
+
+End Class
+
+
+End Namespace
