@@ -4,7 +4,6 @@ Public Class Addnew
     Dim ds As New DataSet()
     Dim da As New OleDbDataAdapter()
     Dim sql As String
-    Dim conholder As String
     Dim rownum As Short
 
     ''' <summary>
@@ -85,21 +84,28 @@ Handles MyBase.FormClosing
         Sav()
     End Sub
 
-    Private Sub Sav()
+    ''' <summary>
+    ''' Opens con on the database that Sav writes to and TDir.RLDATA reads.
+    ''' </summary>
+    Friend Shared Sub OpenData(ByVal con As OleDbConnection)
         ' The database path is the first value in SString.ini beside the program. If that path
         ' fails to open, DataStorage.dta in the same folder is used.
+        Dim conholder As String = ""
         FileOpen(1, "" & Application.StartupPath & "\SString.ini", OpenMode.Input)
         Input(1, conholder)
         FileClose(1)
         con.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;Data Source = " & conholder & ""
         Try
             con.Open()
-            sql = "SELECT * FROM Directions"
         Catch ex As Exception
             con.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;Data Source = " & Application.StartupPath & "\DataStorage.dta"
             con.Open()
-            sql = "SELECT * FROM Directions"
         End Try
+    End Sub
+
+    Private Sub Sav()
+        OpenData(con)
+        sql = "SELECT * FROM Directions"
         da = New OleDbDataAdapter(sql, con)
         da.Fill(ds, "Book")
         con.Close()
