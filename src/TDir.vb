@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Public Class TDir
     Dim con As New OleDbConnection()
     Dim ds As New DataSet()
-    Dim da As New OleDbDataAdapter()
 
     ''' <summary>
     ''' The boxes are bound to the same table as LK, so they show the entry picked in it.
@@ -30,7 +29,7 @@ Public Class TDir
     ''' </summary>
     Public Sub RLDATA()
         Addnew.OpenData(con)
-        da = New OleDbDataAdapter("SELECT * FROM Directions", con)
+        Dim da As New OleDbDataAdapter("SELECT * FROM Directions", con)
         ds.Clear()
         da.Fill(ds, "Book")
         con.Close()
