@@ -8,19 +8,20 @@ Public Class TDir
     ''' </summary>
     Private Sub TDir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RLDATA()
+        Dim book As DataTable = ds.Tables("Book")
         LK.DisplayMember = "Fname"
-        LK.DataSource = ds.Tables("Book")
-        t1.DataBindings.Add("Text", ds.Tables("Book"), "Fname")
-        t2.DataBindings.Add("Text", ds.Tables("Book"), "Address")
-        t3.DataBindings.Add("Text", ds.Tables("Book"), "City")
-        t4.DataBindings.Add("Text", ds.Tables("Book"), "State")
-        t5.DataBindings.Add("Text", ds.Tables("Book"), "Zip")
-        t6.DataBindings.Add("Text", ds.Tables("Book"), "Phone1")
-        t7.DataBindings.Add("Text", ds.Tables("Book"), "Ext1")
-        t8.DataBindings.Add("Text", ds.Tables("Book"), "Phone2")
-        t9.DataBindings.Add("Text", ds.Tables("Book"), "Ext2")
-        t10.DataBindings.Add("Text", ds.Tables("Book"), "Memm")
-        t11.DataBindings.Add("Text", ds.Tables("Book"), "Directions")
+        LK.DataSource = book
+        t1.DataBindings.Add("Text", book, "Fname")
+        t2.DataBindings.Add("Text", book, "Address")
+        t3.DataBindings.Add("Text", book, "City")
+        t4.DataBindings.Add("Text", book, "State")
+        t5.DataBindings.Add("Text", book, "Zip")
+        t6.DataBindings.Add("Text", book, "Phone1")
+        t7.DataBindings.Add("Text", book, "Ext1")
+        t8.DataBindings.Add("Text", book, "Phone2")
+        t9.DataBindings.Add("Text", book, "Ext2")
+        t10.DataBindings.Add("Text", book, "Memm")
+        t11.DataBindings.Add("Text", book, "Directions")
 
     End Sub
 
