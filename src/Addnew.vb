@@ -92,8 +92,11 @@ Handles MyBase.FormClosing
         ' fails to open, DataStorage.dta in the same folder is used.
         Dim conholder As String = ""
         FileOpen(1, "" & Application.StartupPath & "\SString.ini", OpenMode.Input)
-        Input(1, conholder)
-        FileClose(1)
+        Try
+            Input(1, conholder)
+        Finally
+            FileClose(1)
+        End Try
         con.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;Data Source = " & conholder & ""
         Try
             con.Open()

@@ -107,4 +107,13 @@ Public Class DirectionsNotepadTests
         Assert.Equal("Delta Depot", rows(before)("Fname"))
         Assert.False(File.Exists(db & ".missing"))
     End Sub
+
+    <Fact>
+    Public Sub SaveFailsOnAnEmptySStringAndWorksOnceItNamesTheDatabaseAgain()
+        File.WriteAllText(ini, "")
+        Assert.Throws(Of EndOfStreamException)(Sub() AddEntry("Echo Lane", ""))
+        File.WriteAllText(ini, """" & db & """")
+        AddEntry("Foxtrot Co", "")
+        Assert.Equal("Foxtrot Co", Query(db, "SELECT * FROM Directions").Rows(0)("Fname"))
+    End Sub
 End Class
