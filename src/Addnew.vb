@@ -20,7 +20,7 @@ Handles MyBase.FormClosing
     ''' <summary>
     ''' New stays disabled until an entry has been saved.
     ''' </summary>
-    Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Addnew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         t1.Text = ""
         t2.Text = ""
         t3.Text = ""
