@@ -91,13 +91,13 @@ Handles MyBase.FormClosing
         ' The database path is the first value in SString.ini beside the program. If that path
         ' fails to open, DataStorage.dta in the same folder is used.
         Dim conholder As String = ""
-        FileOpen(1, "" & Application.StartupPath & "\SString.ini", OpenMode.Input)
+        FileOpen(1, Application.StartupPath & "\SString.ini", OpenMode.Input)
         Try
             Input(1, conholder)
         Finally
             FileClose(1)
         End Try
-        con.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;Data Source = " & conholder & ""
+        con.ConnectionString = "PROVIDER=Microsoft.jet.OLEDB.4.0;Data Source = " & conholder
         Try
             con.Open()
         Catch ex As Exception
